@@ -19,7 +19,7 @@ Public Class Form1
     Private val_TOTAL As Decimal
     Private val_VAT As Decimal = 1.2
 
-    Private val_ORDER As String
+    Friend val_ORDER As String
 
     ''' <summary>
     ''' The three base buttons act as one choice. Clicking one marks it Aqua, resets the other two
@@ -211,9 +211,8 @@ Public Class Form1
             val_DISCOUNTcost = txt_discount.Text
             val_CUSTOMER = txt_customer.Text
             val_ORDERNUMBER = txt_ordernumber.Text
-            ' For the same pizza at 10%: (10.99 + 1.50) * 1.4 * (1 - 10 * 0.01) = 15.7374. Here
-            ' val_VAT is not applied.
-            val_TOTAL = (val_BASEcost + val_TOPPINGScost) * val_SIZEcost * (1 - Convert.ToDouble(val_DISCOUNTcost) * 0.01) ' Instead, if the customer selects a percentage discount, it is calculated accordingly
+            ' For the same pizza at 10%: (10.99 + 1.50) * 1.4 * (1 - 10 * 0.01) * 1.2 = 18.88488.
+            val_TOTAL = (val_BASEcost + val_TOPPINGScost) * val_SIZEcost * (1 - Convert.ToDouble(val_DISCOUNTcost) * 0.01) * val_VAT ' Instead, if the customer selects a percentage discount, it is calculated accordingly
             txt_calculate.Text = "Pizza Base: " & val_BASE & vbNewLine & _
                      "--cost: " & val_BASEcost & vbNewLine & _
                      "Pizza Size: " & val_SIZE & vbNewLine & _

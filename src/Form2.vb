@@ -2,9 +2,9 @@ Public Class Form2
 
     Private Sub btn_load_Click(sender As Object, e As EventArgs) Handles btn_load.Click
 
-        ' Exact text match, so only Form1's current order ever loads.
+        ' Exact text match, so only the order that Form1 saved loads.
         If txt_number.Text = Form1.txt_ordernumber.Text Then
-            txt_order.Text = Form1.txt_calculate.Text
+            txt_order.Text = Form1.val_ORDER
         End If
 
     End Sub

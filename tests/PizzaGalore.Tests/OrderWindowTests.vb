@@ -101,6 +101,13 @@ Public Class OrderWindowTests
     End Sub
 
     <Fact>
+    Public Sub CalculateWithAPercentDiscountIncludesVAT()
+        Calculate("10", "%")
+        Assert.Contains("TOTAL: 18.88488", order.txt_calculate.Text)
+        Assert.Contains("--discount: 10%", order.txt_calculate.Text)
+    End Sub
+
+    <Fact>
     Public Sub ADiscountThatIsNotANumberLeavesTheSummary()
         Dim before = order.txt_calculate.Text
         Calculate("")
@@ -118,6 +125,21 @@ Public Class OrderWindowTests
         orders.txt_number.Text = "7"
         orders.btn_load.PerformClick()
         Assert.Equal(before, orders.txt_order.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LoadShowsTheSavedOrderNotTheCurrentOne()
+        Calculate("2")
+        Dim saved = order.txt_calculate.Text
+        order.btn_save.PerformClick()
+        order.txt_discount.Text = "3"
+        order.btn_calculate.PerformClick()
+        Assert.NotEqual(saved, order.txt_calculate.Text)
+        order.btn_load.PerformClick()
+        Dim orders = Global.Pizza_Galore.My.MyProject.Forms.Form2
+        orders.txt_number.Text = "42"
+        orders.btn_load.PerformClick()
+        Assert.Equal(saved, orders.txt_order.Text)
     End Sub
 
 End Class
