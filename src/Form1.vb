@@ -202,7 +202,7 @@ Public Class Form1
                                  "Toppings: " & val_TOPPINGS & vbNewLine & _
                                  "--cost: " & val_TOPPINGScost & vbNewLine & _
                                  "--discount: " & "£" & val_DISCOUNTcost & vbNewLine & _
-                                 "TOTAL: " & val_TOTAL & " (VAT included = " & "£" & val_TOTAL / 5 & ")" & vbNewLine & vbNewLine & _
+                                 "TOTAL: " & val_TOTAL & " (VAT included = " & "£" & val_TOTAL / 6 & ")" & vbNewLine & vbNewLine & _
                                  "Customer: " & val_CUSTOMER & vbNewLine & _
                                  "Order Number: " & val_ORDERNUMBER
 
@@ -220,7 +220,7 @@ Public Class Form1
                      "Toppings: " & val_TOPPINGS & vbNewLine & _
                      "--cost: " & val_TOPPINGScost & vbNewLine & _
                      "--discount: " & val_DISCOUNTcost & "%" & vbNewLine & _
-                     "TOTAL: " & val_TOTAL & " (VAT included = " & "£" & val_TOTAL / 5 & ")" & vbNewLine & vbNewLine & _
+                     "TOTAL: " & val_TOTAL & " (VAT included = " & "£" & val_TOTAL / 6 & ")" & vbNewLine & vbNewLine & _
                      "Customer: " & val_CUSTOMER & vbNewLine & _
                      "Order Number: " & val_ORDERNUMBER
         End If

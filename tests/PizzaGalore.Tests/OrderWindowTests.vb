@@ -94,7 +94,7 @@ Public Class OrderWindowTests
     <Fact>
     Public Sub CalculateWithAPoundDiscount()
         Calculate("2")
-        Assert.Contains("TOTAL: 18.5832", order.txt_calculate.Text)
+        Assert.Contains("TOTAL: 18.5832 (VAT included = £3.0972)", order.txt_calculate.Text)
         Assert.Contains("--discount: £2", order.txt_calculate.Text)
         Assert.Contains("Customer: Ann", order.txt_calculate.Text)
         Assert.Contains("Order Number: 42", order.txt_calculate.Text)
@@ -103,7 +103,7 @@ Public Class OrderWindowTests
     <Fact>
     Public Sub CalculateWithAPercentDiscountIncludesVAT()
         Calculate("10", "%")
-        Assert.Contains("TOTAL: 18.88488", order.txt_calculate.Text)
+        Assert.Contains("TOTAL: 18.88488 (VAT included = £3.14748)", order.txt_calculate.Text)
         Assert.Contains("--discount: 10%", order.txt_calculate.Text)
     End Sub
 
