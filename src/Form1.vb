@@ -52,7 +52,7 @@ Public Class Form1
         lbl_cost_base.Text = "" & "£8.99"
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btn_size_small.Click
+    Private Sub btn_size_small_Click(sender As Object, e As EventArgs) Handles btn_size_small.Click
         btn_size_small.BackColor = Color.Aqua
         btn_size_big.BackColor = Color.Orange
         val_SIZE = "Small"
