@@ -87,11 +87,11 @@ Public Class Form1
         If btn_mushrooms.BackColor = Color.Orange Then 'Two same-states, one color/one each, buttons: Each buttons uses the same toppings count and toppings costs = same color
             btn_mushrooms.BackColor = Color.Aqua
             val_TOPPINGS = val_TOPPINGS + 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) + 0.5
+            val_TOPPINGScost = val_TOPPINGScost + 0.5
         Else
             btn_mushrooms.BackColor = Color.Orange
             val_TOPPINGS = val_TOPPINGS - 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) - 0.5
+            val_TOPPINGScost = val_TOPPINGScost - 0.5
         End If
 
         ' The cost is shown unformatted, so three toppings display as "£1.5".
@@ -102,11 +102,11 @@ Public Class Form1
         If btn_pepperoni.BackColor = Color.Orange Then
             btn_pepperoni.BackColor = Color.Aqua
             val_TOPPINGS = val_TOPPINGS + 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) + 0.5
+            val_TOPPINGScost = val_TOPPINGScost + 0.5
         Else
             btn_pepperoni.BackColor = Color.Orange
             val_TOPPINGS = val_TOPPINGS - 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) - 0.5
+            val_TOPPINGScost = val_TOPPINGScost - 0.5
         End If
         lbl_cost_toppings.Text = "£" & val_TOPPINGScost
     End Sub
@@ -115,11 +115,11 @@ Public Class Form1
         If btn_mozzarella.BackColor = Color.Orange Then
             btn_mozzarella.BackColor = Color.Aqua
             val_TOPPINGS = val_TOPPINGS + 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) + 0.5
+            val_TOPPINGScost = val_TOPPINGScost + 0.5
         Else
             btn_mozzarella.BackColor = Color.Orange
             val_TOPPINGS = val_TOPPINGS - 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) - 0.5
+            val_TOPPINGScost = val_TOPPINGScost - 0.5
         End If
 
         lbl_cost_toppings.Text = "£" & val_TOPPINGScost
@@ -129,11 +129,11 @@ Public Class Form1
         If btn_ham.BackColor = Color.Orange Then
             btn_ham.BackColor = Color.Aqua
             val_TOPPINGS = val_TOPPINGS + 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) + 0.5
+            val_TOPPINGScost = val_TOPPINGScost + 0.5
         Else
             btn_ham.BackColor = Color.Orange
             val_TOPPINGS = val_TOPPINGS - 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) - 0.5
+            val_TOPPINGScost = val_TOPPINGScost - 0.5
         End If
 
         lbl_cost_toppings.Text = "£" & val_TOPPINGScost
@@ -143,11 +143,11 @@ Public Class Form1
         If btn_chicken.BackColor = Color.Orange Then
             btn_chicken.BackColor = Color.Aqua
             val_TOPPINGS = val_TOPPINGS + 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) + 0.5
+            val_TOPPINGScost = val_TOPPINGScost + 0.5
         Else
             btn_chicken.BackColor = Color.Orange
             val_TOPPINGS = val_TOPPINGS - 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) - 0.5
+            val_TOPPINGScost = val_TOPPINGScost - 0.5
         End If
 
         lbl_cost_toppings.Text = "£" & val_TOPPINGScost
@@ -157,11 +157,11 @@ Public Class Form1
         If btn_pineapple.BackColor = Color.Orange Then
             btn_pineapple.BackColor = Color.Aqua
             val_TOPPINGS = val_TOPPINGS + 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) + 0.5
+            val_TOPPINGScost = val_TOPPINGScost + 0.5
         Else
             btn_pineapple.BackColor = Color.Orange
             val_TOPPINGS = val_TOPPINGS - 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) - 0.5
+            val_TOPPINGScost = val_TOPPINGScost - 0.5
         End If
 
         lbl_cost_toppings.Text = "£" & val_TOPPINGScost
@@ -171,11 +171,11 @@ Public Class Form1
         If btn_garlic.BackColor = Color.Orange Then
             btn_garlic.BackColor = Color.Aqua
             val_TOPPINGS = val_TOPPINGS + 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) + 0.5
+            val_TOPPINGScost = val_TOPPINGScost + 0.5
         Else
             btn_garlic.BackColor = Color.Orange
             val_TOPPINGS = val_TOPPINGS - 1
-            val_TOPPINGScost = Convert.ToDouble(val_TOPPINGScost) - 0.5
+            val_TOPPINGScost = val_TOPPINGScost - 0.5
         End If
 
         lbl_cost_toppings.Text = "£" & val_TOPPINGScost
@@ -212,7 +212,7 @@ Public Class Form1
             val_CUSTOMER = txt_customer.Text
             val_ORDERNUMBER = txt_ordernumber.Text
             ' For the same pizza at 10%: (10.99 + 1.50) * 1.4 * (1 - 10 * 0.01) * 1.2 = 18.88488.
-            val_TOTAL = (val_BASEcost + val_TOPPINGScost) * val_SIZEcost * (1 - Convert.ToDouble(val_DISCOUNTcost) * 0.01) * val_VAT ' Instead, if the customer selects a percentage discount, it is calculated accordingly
+            val_TOTAL = (val_BASEcost + val_TOPPINGScost) * val_SIZEcost * (1 - val_DISCOUNTcost * 0.01) * val_VAT ' Instead, if the customer selects a percentage discount, it is calculated accordingly
             txt_calculate.Text = "Pizza Base: " & val_BASE & vbNewLine & _
                      "--cost: " & val_BASEcost & vbNewLine & _
                      "Pizza Size: " & val_SIZE & vbNewLine & _
